@@ -1,6 +1,7 @@
 Public Class Form2
 
     Dim f As Integer
+    Const raisePercent As Integer = 10
 
     Private Sub Label1_Click(sender As Object, e As EventArgs) Handles Label1.Click, Label2.Click, Label3.Click, Label4.Click, labenum.Click, lablh1.Click, labelh2.Click, lablem.Click
     End Sub
@@ -9,6 +10,18 @@ Public Class Form2
     ''' Handles both buttons, so code added here must check sender to tell next from exit.
     ''' </summary>
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click, Button2.Click
+        If sender Is Button2 Then
+            Close()
+            Return
+        End If
+        Dim h1 As Decimal
+        If Not Decimal.TryParse(InputBox("حقوق فعلی کارمند بعدی را وارد کنید"), h1) Then Return
+        f += 1
+        labenum.Text = f
+        lablh1.Text = h1
+        Dim raise As Decimal = h1 * raisePercent / 100
+        labelh2.Text = h1 + raise
+        lablem.Text = raise
     End Sub
 
     Private Sub Form2_Load(sender As Object, e As EventArgs) Handles MyBase.Load
