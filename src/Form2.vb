@@ -1,6 +1,6 @@
 Public Class Form2
 
-    Dim f As Integer
+    Dim employeeNumber As Integer
     Const raisePercent As Integer = 10
 
     Private Sub Label1_Click(sender As Object, e As EventArgs) Handles Label1.Click, Label2.Click, Label3.Click, Label4.Click, labenum.Click, lablh1.Click, labelh2.Click, lablem.Click
@@ -16,8 +16,8 @@ Public Class Form2
         End If
         Dim h1 As Decimal
         If Not Decimal.TryParse(InputBox("حقوق فعلی کارمند بعدی را وارد کنید"), h1) Then Return
-        f += 1
-        labenum.Text = f
+        employeeNumber += 1
+        labenum.Text = employeeNumber
         lablh1.Text = h1
         Dim raise As Decimal = h1 * raisePercent / 100
         labelh2.Text = h1 + raise
@@ -25,6 +25,6 @@ Public Class Form2
     End Sub
 
     Private Sub Form2_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        f = 0
+        employeeNumber = 0
     End Sub
 End Class
