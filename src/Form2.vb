@@ -14,13 +14,13 @@ Public Class Form2
             Close()
             Return
         End If
-        Dim h1 As Decimal
-        If Not Decimal.TryParse(InputBox("حقوق فعلی کارمند بعدی را وارد کنید"), h1) Then Return
+        Dim salary As Decimal
+        If Not Decimal.TryParse(InputBox("حقوق فعلی کارمند بعدی را وارد کنید"), salary) Then Return
         employeeNumber += 1
         labenum.Text = employeeNumber
-        lablh1.Text = h1
-        Dim raise As Decimal = h1 * raisePercent / 100
-        labelh2.Text = h1 + raise
+        lablh1.Text = salary
+        Dim raise As Decimal = salary * raisePercent / 100
+        labelh2.Text = salary + raise
         lablem.Text = raise
     End Sub
 
