@@ -7,7 +7,7 @@ Public Class Form2
     End Sub
 
     ''' <summary>
-    ''' Handles both buttons, so code added here must check sender to tell next from exit.
+    ''' Handles both buttons; sender tells next employee from exit.
     ''' </summary>
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click, Button2.Click
         If sender Is Button2 Then
